@@ -216,6 +216,24 @@ Public Class setUploadFileToDBRequest
     End Sub
 End Class
 
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="setUploadFileToDBResponse", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+Public Class setUploadFileToDBResponse
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    Public setUploadFileToDBResult As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal setUploadFileToDBResult As String)
+        MyBase.New
+        Me.setUploadFileToDBResult = setUploadFileToDBResult
+    End Sub
+End Class
+
 ''' <summary>
 ''' Request for setUploadFileToPath. It differs from setUploadFileToDBRequest only by
 ''' strToVirtualFolder at Order 3, which pushes every later member one slot down.
