@@ -13,10 +13,21 @@ Public Class OperationTests
         Return client.setContact(Key, User, Password, "", name, name & "@example.com", "", "", 1, 2, 1990, inactive, category, "")
     End Function
 
+    Private Function AddTask() As String
+        Return client.setTask(Key, User, Password, "", "CALL", "P-1", "Call back", "", "open", 2, "P-1", "P-2", "", "2026-12-01", "2026-12-20", "", "")
+    End Function
+
     Private Function Table(name As String) As String
         Dim result As String = Nothing
         client.getQData(Key, User, Password, result, name)
         Return result
+    End Function
+
+    ''' <summary>The row of the stand-in's table whose column holds the key, read back through getQData.</summary>
+    Private Function Row(name As String, column As String, key As String) As DataRow
+        Dim data As New DataSet()
+        data.ReadXml(New StringReader(Table(name)))
+        Return data.Tables.Cast(Of DataTable)().SelectMany(Function(t) t.Select()).FirstOrDefault(Function(r) r(column).ToString() = key)
     End Function
 
     <Fact>
@@ -93,10 +104,22 @@ Public Class OperationTests
     End Sub
 
     <Fact>
-    Public Sub ConnectionInfoDataAndDataSets()
+    Public Sub ConnectionInfoIsOneLine()
         Assert.Equal("Main;CNX-1", client.getCNXInfo(Key, User, Password))
+    End Sub
+
+    <Fact>
+    Public Sub ConnectionDataIsTheAccountsConnection()
         Assert.Equal({"CNX-1"}, Column(client.getCNXData(Key, User, Password), "Key"))
+    End Sub
+
+    <Fact>
+    Public Sub ConnectionsComeAsADataSet()
         Assert.Equal(2, client.getCNX(Key, User, Password).Tables(0).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ConnectionByKeyComesAsADataSet()
         Assert.Equal("Main", client.getCNXbyPK(Key, User, Password).Tables(0).Rows(0)("Name"))
     End Sub
 
@@ -141,12 +164,22 @@ Public Class OperationTests
     End Sub
 
     <Fact>
-    Public Sub CatalogProductsImagesAndStock()
+    Public Sub CatalogProductsAreFilteredAndSearched()
         Dim result As String = Nothing
         Assert.True(client.getCatalogProds(Key, User, Password, result, "Family = 'Chairs'", "Oak", False))
         Assert.Equal({"PR-1"}, Column(result, "ProductKey"))
+    End Sub
+
+    <Fact>
+    Public Sub CatalogProductImagesAreFiltered()
+        Dim result As String = Nothing
         Assert.True(client.getCatalogProdImgs(Key, User, Password, result, "ProductKey = 'PR-2'"))
         Assert.Equal({"oak-table.png"}, Column(result, "Image"))
+    End Sub
+
+    <Fact>
+    Public Sub CatalogProductStockIsFiltered()
+        Dim result As String = Nothing
         Assert.True(client.getCatalogProdStock(Key, User, Password, result, "ProductKey = 'PR-1'"))
         Assert.Equal({"7", "3"}, Column(result, "Quantity"))
     End Sub
@@ -169,8 +202,12 @@ Public Class OperationTests
     End Sub
 
     <Fact>
-    Public Sub LoginAnsweredAsTextAndAsArray()
+    Public Sub LoginIsAnsweredAsText()
         Assert.Equal({"ana@example.com"}, Column(client.validateAccountByLoginXML(Key, User, Password, "ana", "ana-pw"), "Email"))
+    End Sub
+
+    <Fact>
+    Public Sub LoginIsAnsweredAsAnArray()
         Dim info() As Object = Nothing
         Assert.Equal("OK", client.validateAccountByLogin(Key, User, Password, "ana", "ana-pw", info))
         Assert.Equal(New Object() {"P-1", "Ana Ruiz", "ana@example.com"}, info)
@@ -184,18 +221,33 @@ Public Class OperationTests
     End Sub
 
     <Fact>
-    Public Sub TaskIsAddedChangedRelatedNotifiedAndGivenAField()
-        Dim task = client.setTask(Key, User, Password, "", "CALL", "P-1", "Call back", "", "open", 2, "P-1", "P-2", "", "2026-12-01", "2026-12-20", "", "")
+    Public Sub SetTaskAddsThenChangesTheTask()
+        Dim task = AddTask()
         Assert.Equal(task, client.setTask(Key, User, Password, task, "CALL", "P-1", "Call back", "", "done", 2, "P-1", "P-2", "", "2026-12-01", "2026-12-20", "", ""))
+        Assert.Equal("done", Row("Tasks", "TaskKey", task)("Status"))
+    End Sub
+
+    <Fact>
+    Public Sub TaskContactIsRelatedThenRemoved()
+        Dim task = AddTask()
         Assert.Equal("OK", client.setTaskContactRelated(Key, User, Password, task, "P-2", 1))
-        Assert.Contains("P-2", Column(Table("TaskContacts"), "PersonKey"))
+        Assert.Equal("P-2", Row("TaskContacts", "TaskKey", task)("PersonKey"))
         client.setTaskContactRelated(Key, User, Password, task, "P-2", 0)
-        Assert.DoesNotContain("P-2", Column(Table("TaskContacts"), "PersonKey"))
+        Assert.Null(Row("TaskContacts", "TaskKey", task))
+    End Sub
+
+    <Fact>
+    Public Sub TaskIsMarkedNotified()
+        Dim task = AddTask()
         Assert.Equal("OK", client.setTaskNotify(Key, User, Password, task))
+        Assert.Equal("true", Row("Tasks", "TaskKey", task)("Notified"))
+    End Sub
+
+    <Fact>
+    Public Sub TaskCustomFieldIsStored()
+        Dim task = AddTask()
         Assert.Equal("OK", client.setTaskCustomFieldValue(Key, User, Password, task, "ROOM", "B12"))
-        Assert.Equal({"done"}, Column(Table("Tasks"), "Status"))
-        Assert.Equal({"true"}, Column(Table("Tasks"), "Notified"))
-        Assert.Equal({"B12"}, Column(Table("TaskFields"), "Value"))
+        Assert.Equal("B12", Row("TaskFields", "OwnerKey", task)("Value"))
     End Sub
 
     <Fact>
