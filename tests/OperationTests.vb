@@ -25,9 +25,7 @@ Public Class OperationTests
 
     ''' <summary>The row of the stand-in's table whose column holds the key, read back through getQData.</summary>
     Private Function Row(name As String, column As String, key As String) As DataRow
-        Dim data As New DataSet()
-        data.ReadXml(New StringReader(Table(name)))
-        Return data.Tables.Cast(Of DataTable)().SelectMany(Function(t) t.Select()).FirstOrDefault(Function(r) r(column).ToString() = key)
+        Return Rows(Table(name)).FirstOrDefault(Function(r) r(column).ToString() = key)
     End Function
 
     <Fact>

@@ -36,11 +36,15 @@ End Class
 Public Module Seed
     Public Const Key As String = "KEY-1", User As String = "api", Password As String = "secret"
 
-    ''' <summary>The values of one column of the rows in a DataSet's XML.</summary>
-    Public Function Column(xml As String, name As String) As String()
+    ''' <summary>The rows of the first table in a DataSet's XML.</summary>
+    Public Function Rows(xml As String) As DataRow()
         Dim data As New DataSet()
         data.ReadXml(New StringReader(xml))
-        If data.Tables.Count = 0 Then Return {}
-        Return data.Tables(0).Select().Select(Function(row) row(name).ToString()).ToArray()
+        Return If(data.Tables.Count = 0, {}, data.Tables(0).Select())
+    End Function
+
+    ''' <summary>The values of one column of the rows in a DataSet's XML.</summary>
+    Public Function Column(xml As String, name As String) As String()
+        Return Rows(xml).Select(Function(row) row(name).ToString()).ToArray()
     End Function
 End Module
