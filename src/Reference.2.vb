@@ -10,7 +10,7 @@ Option Explicit On
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getSalesRanking", WrapperNamespace:="http://service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getSalesRanking", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getSalesRankingRequest
     
     ''' <summary>
@@ -18,13 +18,13 @@ Public Class getSalesRankingRequest
     ''' Order 0 to 2 in every request here, so renumbering or inserting a member shifts every
     ''' later element out of the sequence the service expects.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
     ''' <summary>
@@ -32,10 +32,10 @@ Public Class getSalesRankingRequest
     ''' (ByRef) parameter is carried: the value sent here comes back in the response member of
     ''' the same name.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strResult As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strWhere As String
     
     ''' <summary>
@@ -66,17 +66,17 @@ End Class
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getSalesRankingResponse", WrapperNamespace:="http://service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getSalesRankingResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getSalesRankingResponse
     
     ''' <summary>
     ''' This is a Boolean value type, so if the element is missing or its namespace does not
     ''' match, it stays False. A failed call and a missing element then look the same.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public getSalesRankingResult As Boolean
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strResult As String
     
     Public Sub New()
@@ -92,41 +92,41 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getUserAccess", WrapperNamespace:="http://service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getUserAccess", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getUserAccessRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
     ''' <summary>
     ''' strResult is sent again here as an in/out value, like strResult in getSalesRanking.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strResult As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strUserPK As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=5)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=5)>  _
     Public strAccPK As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=6)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=6)>  _
     Public strAppPK As String
     
     ''' <summary>
     ''' blnLicense and strEquipmentPK also appear in getUserAccessResponse, so both go out with
     ''' the request and come back possibly changed.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=7)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=7)>  _
     Public blnLicense As Boolean
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=8)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=8)>  _
     Public strEquipmentPK As String
     
     Public Sub New()
@@ -149,23 +149,23 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getUserAccessResponse", WrapperNamespace:="http://service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getUserAccessResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getUserAccessResponse
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public getUserAccessResult As Boolean
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strResult As String
     
     ''' <summary>
     ''' Together with strEquipmentPK, this holds the returned values of the in/out parameters
     ''' sent in the request.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public blnLicense As Boolean
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strEquipmentPK As String
     
     Public Sub New()
@@ -183,22 +183,22 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="validateAccountByLogin", WrapperNamespace:="http://service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="validateAccountByLogin", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class validateAccountByLoginRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strLogin As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strPass As String
     
     ''' <summary>
@@ -206,7 +206,7 @@ Public Class validateAccountByLoginRequest
     ''' serializer can write and read back. This array is also returned in the response, making
     ''' it an in/out parameter.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=5)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=5)>  _
     Public arrStrPerInfo() As Object
     
     Public Sub New()
@@ -226,16 +226,16 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="validateAccountByLoginResponse", WrapperNamespace:="http://service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="validateAccountByLoginResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class validateAccountByLoginResponse
     
     ''' <summary>
     ''' Unlike the other responses, the return value here is a String rather than a Boolean.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public validateAccountByLoginResult As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public arrStrPerInfo() As Object
     
     Public Sub New()
@@ -251,16 +251,16 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getDocData", WrapperNamespace:="http://service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getDocData", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getDocDataRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
     ''' <summary>
@@ -268,45 +268,45 @@ Public Class getDocDataRequest
     ''' sent, with zero when left unset. The service cannot tell an explicit zero from an
     ''' omitted one.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public intType As Integer
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strResult As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=5)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=5)>  _
     Public strPKReg As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=6)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=6)>  _
     Public strPKVersion As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=7)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=7)>  _
     Public intTop As Integer
     
     ''' <summary>
     ''' strWhere, strOrderBy, strGroupBy and strWhereAdc are sent as plain strings with no
     ''' checks on this side. Their content is passed to the service exactly as given.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=8)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=8)>  _
     Public strWhere As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=9)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=9)>  _
     Public strOrderBy As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=10)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=10)>  _
     Public strGroupBy As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=11)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=11)>  _
     Public strWhereAdc As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=12)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=12)>  _
     Public intPageSize As Integer
     
     ''' <summary>
     ''' Paging is described only by intPageSize and intPageNumber. How the service counts pages
     ''' and treats zero values is decided by the service, not by this message.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=13)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=13)>  _
     Public intPageNumber As Integer
     
     Public Sub New()
@@ -334,17 +334,17 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getDocDataResponse", WrapperNamespace:="http://service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getDocDataResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getDocDataResponse
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public getDocDataResult As Boolean
     
     ''' <summary>
     ''' strResult carries back the in/out value sent in getDocDataRequest, and getDocDataResult,
     ''' at Order 0, is the operation's Boolean return.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strResult As String
     
     Public Sub New()

@@ -10,7 +10,7 @@ Option Explicit On
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getGlobalContactDS", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getGlobalContactDS", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getGlobalContactDSRequest
     
     ''' <summary>
@@ -18,22 +18,22 @@ Public Class getGlobalContactDSRequest
     ''' credential members take slots 0 to 2 and the operation's own arguments start at 3, so
     ''' inserting or renumbering a member moves everything after it.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public dsData As Global.System.Data.DataSet
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strWhere As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=5)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=5)>  _
     Public strOrderBy As String
     
     ''' <summary>
@@ -67,17 +67,17 @@ End Class
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getGlobalContactDSResponse", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getGlobalContactDSResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getGlobalContactDSResponse
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public getGlobalContactDSResult As String
     
     ''' <summary>
     ''' The DataSet comes back as a new instance built from the reply. Any changes the service
     ''' made appear here and never in the DataSet that was passed in the request.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public dsData As Global.System.Data.DataSet
     
     Public Sub New()
@@ -97,22 +97,22 @@ End Class
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getQData", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getQData", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getQDataRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strResult As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strQuery As String
     
     Public Sub New()
@@ -135,17 +135,17 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getQDataResponse", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getQDataResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getQDataResponse
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public getQDataResult As String
     
     ''' <summary>
     ''' strResult exists in both the request and the response under the same name. After the
     ''' call, read this member; the request object's copy is not updated.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strResult As String
     
     Public Sub New()
@@ -162,19 +162,19 @@ End Class
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="setUploadFileToDB", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="setUploadFileToDB", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class setUploadFileToDBRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strFileName As String
     
     ''' <summary>
@@ -182,7 +182,7 @@ Public Class setUploadFileToDBRequest
     ''' A 3,000-byte chunk becomes 4,000 characters, and the larger size is what counts against
     ''' the binding's message size limit.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=4),  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4),  _
      System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>  _
     Public bBuffer() As Byte
     
@@ -190,14 +190,14 @@ Public Class setUploadFileToDBRequest
     ''' Declared as Long, so the offset is 64-bit and can address positions beyond
     ''' Integer.MaxValue (2,147,483,647), where an Integer offset would stop at about 2 GB.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=5)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=5)>  _
     Public lngOffset As Long
     
     ''' <summary>
     ''' Sent as an Integer, not a Boolean, so any whole number reaches the service. Nothing on
     ''' this side limits which values are passed.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=6)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=6)>  _
     Public intOverwrite As Integer
     
     Public Sub New()
@@ -218,10 +218,10 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="setUploadFileToDBResponse", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="setUploadFileToDBResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class setUploadFileToDBResponse
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public setUploadFileToDBResult As String
     
     Public Sub New()
@@ -240,29 +240,29 @@ End Class
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="setUploadFileToPath", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="setUploadFileToPath", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class setUploadFileToPathRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strToVirtualFolder As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strFileName As String
     
     ''' <summary>
     ''' Encoded as base64 like the buffer in setUploadFileToDBRequest, so the same one-third
     ''' growth applies when sizing chunks against the message limit.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=5),  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=5),  _
      System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>  _
     Public bBuffer() As Byte
     
@@ -270,14 +270,14 @@ Public Class setUploadFileToPathRequest
     ''' Same 64-bit offset as in setUploadFileToDBRequest. Keep it Long so both upload requests
     ''' accept the same range.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=6)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=6)>  _
     Public lngOffset As Long
     
     ''' <summary>
     ''' Integer like intOverwrite in setUploadFileToDBRequest. An object built with the
     ''' parameterless constructor sends 0 here.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=7)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=7)>  _
     Public intOverwrite As Integer
     
     Public Sub New()
@@ -303,17 +303,17 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="setUploadFileToPathResponse", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="setUploadFileToPathResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class setUploadFileToPathResponse
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public setUploadFileToPathResult As String
     
     ''' <summary>
     ''' The folder comes back in the response under the same name as in the request, so use the
     ''' value returned here rather than the one that was sent.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strToVirtualFolder As String
     
     Public Sub New()
@@ -333,39 +333,39 @@ End Class
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getXMLDoc", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getXMLDoc", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getXMLDocRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strReturnXMLInvoice As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strRegion As String
     
     ''' <summary>
     ''' Both key strings travel as plain strings in the message body next to the credentials.
     ''' Whatever protects them in transit comes from the binding, not from this class.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=5)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=5)>  _
     Public strKeyPrivate As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=6)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=6)>  _
     Public strKeyPublic As String
     
     ''' <summary>
     ''' Each string of the array is serialized in array order, so the order of lines set here is
     ''' the order the service receives.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=7)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=7)>  _
     Public arrStrDocLines() As String
     
     Public Sub New()
@@ -387,17 +387,17 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getXMLDocResponse", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getXMLDocResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getXMLDocResponse
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public getXMLDocResult As Boolean
     
     ''' <summary>
     ''' The document comes back in this member, which has the same name as the request member.
     ''' getXMLDocResult beside it is only a Boolean.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strReturnXMLInvoice As String
     
     Public Sub New()
@@ -418,47 +418,47 @@ End Class
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getERPData", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getERPData", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getERPDataRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
     ''' <summary>
     ''' intType, intTop, intPageSize and intPageNumber are plain Integers with no range check on
     ''' this side. Any that are left unset are sent as 0.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public intType As Integer
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strResult As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=5)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=5)>  _
     Public intTop As Integer
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=6)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=6)>  _
     Public strWhere As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=7)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=7)>  _
     Public strOrderBy As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=8)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=8)>  _
     Public strGroupBy As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=9)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=9)>  _
     Public strWhereAdc As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=10)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=10)>  _
     Public intPageSize As Integer
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=11)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=11)>  _
     Public intPageNumber As Integer
     
     Public Sub New()
@@ -489,17 +489,17 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getERPDataResponse", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getERPDataResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getERPDataResponse
     
     ''' <summary>
     ''' The flag and the data are separate members. The returned text is in strResult, not in
     ''' getERPDataResult.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public getERPDataResult As Boolean
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strResult As String
     
     Public Sub New()
@@ -519,32 +519,32 @@ End Class
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProds", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProds", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getCatalogProdsRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strResult As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strFilter As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=5)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=5)>  _
     Public strSearch As String
     
     ''' <summary>
     ''' A Boolean member is always sent. Built through the parameterless constructor, it goes
     ''' out as False unless it is set.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=6)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=6)>  _
     Public blnMarketplaceCfg As Boolean
     
     Public Sub New()
@@ -565,16 +565,16 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProdsResponse", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProdsResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getCatalogProdsResponse
     
     ''' <summary>
     ''' Boolean flag only; the returned text is in strResult below it.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public getCatalogProdsResult As Boolean
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strResult As String
     
     Public Sub New()
@@ -594,22 +594,22 @@ End Class
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProdImgs", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProdImgs", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getCatalogProdImgsRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strResult As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strWhere As String
     
     Public Sub New()
@@ -628,16 +628,16 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProdImgsResponse", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProdImgsResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getCatalogProdImgsResponse
     
     ''' <summary>
     ''' Boolean flag only; the returned text is in strResult below it.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public getCatalogProdImgsResult As Boolean
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strResult As String
     
     Public Sub New()
@@ -657,22 +657,22 @@ End Class
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProdStock", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProdStock", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getCatalogProdStockRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public strApiKey As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strApiUser As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=2)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=2)>  _
     Public strApiPassword As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=3)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=3)>  _
     Public strResult As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=4)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=4)>  _
     Public strWhere As String
     
     Public Sub New()
@@ -691,16 +691,16 @@ End Class
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProdStockResponse", WrapperNamespace:="http://erp-service.example/", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="getCatalogProdStockResponse", WrapperNamespace:="http://melsara.com/", IsWrapped:=true)>  _
 Public Class getCatalogProdStockResponse
     
     ''' <summary>
     ''' Boolean flag only; the returned text is in strResult below it.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=0)>  _
     Public getCatalogProdStockResult As Boolean
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://erp-service.example/", Order:=1)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://melsara.com/", Order:=1)>  _
     Public strResult As String
     
     Public Sub New()

@@ -261,5 +261,14 @@ Public Class OperationTests
         Assert.StartsWith("refused", client.validateAccountByLogin(Key, User, Password, "ana", "wrong", info))
         Assert.Null(info)
     End Sub
+
+    <Fact>
+    Public Sub EveryMessageIsQualifiedByTheContractNamespace()
+        Dim contract = client.Endpoint.Contract
+        For Each message In contract.Operations.SelectMany(Function(operation) operation.Messages)
+            Assert.Equal(contract.Namespace, message.Body.WrapperNamespace)
+            Assert.All(message.Body.Parts, Sub(part) Assert.Equal(contract.Namespace, part.Namespace))
+        Next
+    End Sub
 End Class
 #End If
