@@ -1,5 +1,5 @@
 #If NETFRAMEWORK Then
-''' <summary>Each job of the library, called under Mono through the client's flat members and the application config.</summary>
+''' <summary>The library's operations, called under Mono through the client's flat members and the application config.</summary>
 <Collection("stand-in")>
 Public Class OperationTests
     Private ReadOnly client As New GPApiClientLibrary_v3SoapClient()
